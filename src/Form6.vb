@@ -308,6 +308,14 @@ Public Class Form6
     End Sub
 
     ''' <summary>
+    ''' True when the text is a whole number that CInt can take.
+    ''' </summary>
+    Function IsInteger(ByVal t As String) As Boolean
+        Dim n As Integer
+        Return Integer.TryParse(t, n)
+    End Function
+
+    ''' <summary>
     ''' Writes one swatch file per ListView2 item, named by its hex code, so duplicate colors
     ''' overwrite the same file. With an empty list the loop does not run and the bar stays at 0 of
     ''' 0.
