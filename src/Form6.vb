@@ -341,17 +341,17 @@ Public Class Form6
 
                 'set file name to save
                 If RadioButtonB1.Checked Then
-                    SelectedImage = PathBox1.Text + "\" + Replace(SelectedColor, "#", "") + ".bmp"
+                    SelectedImage = IO.Path.Combine(PathBox1.Text, Replace(SelectedColor, "#", "") + ".bmp")
                 ElseIf RadioButtonB2.Checked Then
-                    SelectedImage = PathBox1.Text + "\" + Replace(SelectedColor, "#", "") + ".jpg"
+                    SelectedImage = IO.Path.Combine(PathBox1.Text, Replace(SelectedColor, "#", "") + ".jpg")
                 ElseIf RadioButtonB3.Checked Then
-                    SelectedImage = PathBox1.Text + "\" + Replace(SelectedColor, "#", "") + ".png"
+                    SelectedImage = IO.Path.Combine(PathBox1.Text, Replace(SelectedColor, "#", "") + ".png")
                 ElseIf RadioButtonB4.Checked Then
-                    SelectedImage = PathBox1.Text + "\" + Replace(SelectedColor, "#", "") + ".tif"
+                    SelectedImage = IO.Path.Combine(PathBox1.Text, Replace(SelectedColor, "#", "") + ".tif")
                 Else
                     ' This fallback matches the PNG fallback in the save step below, so the
                     ' extension and the format stay in step.
-                    SelectedImage = PathBox1.Text + "\" + Replace(SelectedColor, "#", "") + ".png"
+                    SelectedImage = IO.Path.Combine(PathBox1.Text, Replace(SelectedColor, "#", "") + ".png")
                 End If
 
                 'select dimensions of swatch

@@ -30,6 +30,8 @@ Module Ui
     Function Start(Optional ByVal withData As Boolean = True) As Form1
         Dim app As String = NewAppFolder()
         Dim main As Form1 = MyProject.Forms.Form1
+        ' The shown window's list has its handle; a ListView keeps no selection without one.
+        Dim listHandle As IntPtr = main.ListView2.Handle
         CreateSettings()
         ReadSettings()
         main.settingsxml1 = Path.Combine(app, "Swatch.xml")
