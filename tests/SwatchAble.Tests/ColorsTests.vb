@@ -1,5 +1,6 @@
 ''' <summary>Jobs 12 and 13: the picked colour added to the Colors window, and that window.</summary>
 Public Class ColorsTests
+    Inherits UiTest
 
     ''' <summary>Lists the colours in the main window as an opened collection lists them, and adds each.</summary>
     Friend Shared Function AddColors(ParamArray hex() As String) As Form1
@@ -35,7 +36,7 @@ Public Class ColorsTests
         Assert.True(main.ColorsShowToolStripMenuItem.Enabled)
         Assert.False(main.ColorsHideToolStripMenuItem.Enabled Or main.ColorsClearToolStripMenuItem.Enabled Or main.ExportToolStripMenuItem.Enabled)
 
-        main = AddColors("FF8000")
+        main = AddColors("FF8000", "0080FF")
         Dim colors As Form5 = MyProject.Forms.Form5
         Tick(main.MenuItems1)
         Assert.False(main.ColorsShowToolStripMenuItem.Enabled)
@@ -57,6 +58,19 @@ Public Class ColorsTests
         main.ColorsNotFollowToolStripMenuItem.PerformClick()
         main.Location = New Point(70, 80)
         Assert.Equal(New Point(50 + main.Width + 10, 55), colors.Location)
+
+        ' Colors > Delete removes the selected colour (set009: without asking); Clear asks first.
+        colors.ListView2.Items(0).Selected = True
+        Tick(main.MenuItems1)
+        Assert.True(main.ColorsDeleteToolStripMenuItem.Enabled)
+        set009 = "1"
+        main.ColorsDeleteToolStripMenuItem.PerformClick()
+        Assert.Equal("0080FF", colors.ListView2.Items(0).SubItems(1).Text)
+        set009 = "0"
+        Answer(DialogResult.Yes)
+        main.ColorsClearToolStripMenuItem.PerformClick()
+        Assert.Equal("Confirm Closing", LastDialog)
+        Assert.Equal(0, colors.ListView2.Items.Count)
     End Sub
 
     <Fact>

@@ -1,5 +1,6 @@
 ''' <summary>Job 14: File > Export Colors writes the Colors window's colours as swatch files.</summary>
 Public Class ExportTests
+    Inherits UiTest
 
     Private Shared Function OpenExport() As Form6
         Dim main As Form1 = ColorsTests.AddColors("FF8000", "0080FF")

@@ -1,5 +1,6 @@
 ''' <summary>Jobs 16 and 17: the About box and the web links.</summary>
 Public Class HelpTests
+    Inherits UiTest
 
     <Fact>
     Public Sub AboutShowsTheTitleAndVersion()

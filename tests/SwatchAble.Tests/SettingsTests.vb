@@ -1,5 +1,6 @@
 ''' <summary>Jobs 2 and 15: the settings file, window places and Preferences.</summary>
 Public Class SettingsTests
+    Inherits UiTest
 
     Private Shared Function Saved(ByVal name As String) As String
         Dim xDoc As New Xml.XmlDocument

@@ -1,5 +1,6 @@
 ''' <summary>Jobs 1, 18 and 19: the start, the edit menus and the exit.</summary>
 Public Class StartTests
+    Inherits UiTest
 
     Private Shared Function RunChild(ByVal exe As String, ByVal configHome As String) As Integer
         Dim info As New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False}

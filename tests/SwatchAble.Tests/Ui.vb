@@ -7,17 +7,28 @@ Imports System.Reflection
 Module Ui
 
     ''' <summary>The stand-in data file, copied beside the tests.</summary>
-    ReadOnly DataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data58630.accdb")
+    Public ReadOnly DataFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data58630.accdb")
+
+    ''' <summary>
+    ''' Disposes every form, shown or not, so the next test gets new default instances and no
+    ''' form is left for Mono's finalizers at the end of the run.
+    ''' </summary>
+    Sub CloseAll()
+        Pending.Clear()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        With MyProject.Forms
+            .Form1 = Nothing : .Form2 = Nothing : .Form3 = Nothing : .Form4 = Nothing : .Form5 = Nothing : .Form6 = Nothing
+            .Preferences1 = Nothing : .Startup1 = Nothing
+        End With
+    End Sub
 
     ''' <summary>
     ''' New forms and a new empty ApplicationData (XDG_CONFIG_HOME here) holding the app folder that
     ''' Form1_Load makes; returns that folder.
     ''' </summary>
     Function NewAppFolder() As String
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-        MyProject.Forms.Form1 = Nothing
         Dim root As String = Path.Combine(Path.GetTempPath(), "swatchable-" & Guid.NewGuid().ToString("N"))
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", root)
         Return Directory.CreateDirectory(Path.Combine(root, "BelteZo", "SwatchAble")).FullName
@@ -36,6 +47,9 @@ Module Ui
         ReadSettings()
         main.settingsxml1 = Path.Combine(app, "Swatch.xml")
         main.myPath = Path.Combine(app, "Data58630.accdb")
+        ' Form1_Load enables Pixel Scan once the data file opens; the program runs under a WinForms context.
+        main.ScanToolStripMenuItem.Enabled = withData
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         If withData Then
             File.Copy(DataFile, main.myPath)
             main.MyConnection = Activator.CreateInstance(GetType(Form1).GetField("MyConnection").FieldType, "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & main.myPath & ";Persist Security Info=False;")
@@ -56,18 +70,21 @@ Module Ui
 
     ''' <summary>The caption of the last dialog answered.</summary>
     Public LastDialog As String
+    Private ReadOnly Pending As New Queue(Of Action(Of Form))
+    Private Answered As Form
+    Private WithEvents Watcher As New Timer With {.Interval = 50, .Enabled = True}
 
-    ''' <summary>The next modal dialog that opens is handed to act (as a user would answer it).</summary>
+    ''' <summary>The next modal dialog that opens is handed to act, as a user would answer it.</summary>
     Sub OnDialog(ByVal act As Action(Of Form))
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim d As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                               If d Is Nothing Then Exit Sub
-                               t.Dispose()
-                               LastDialog = d.Text
-                               act(d)
-                           End Sub
-        t.Start()
+        Pending.Enqueue(act)
+    End Sub
+
+    Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick
+        Dim d As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f IsNot Answered)
+        If d Is Nothing OrElse Pending.Count = 0 Then Exit Sub
+        Answered = d
+        LastDialog = d.Text
+        Pending.Dequeue()(d)
     End Sub
 
     Sub Answer(ByVal result As DialogResult)
