@@ -26,7 +26,7 @@ Public Class DataTests
 
     Private Shared Function OpenPicture(ByVal main As Form1, Optional ByVal scale As Integer = 1) As Form2
         ' The open dialogs start in set002; one with pictures in it makes Mono's file dialog draw thumbnails.
-        set002 = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        set002 = NewTempFolder()
         PickFile(Picture(scale))
         main.ScanOpenToolStripMenuItem.PerformClick()
         Return MyProject.Forms.Form2
@@ -68,8 +68,7 @@ Public Class DataTests
         ' A file that is no data file fails in Open or Fill, where Form1_Load shows its status message.
         File.WriteAllText(main.myPath, New String("x"c, 4096))
         Assert.ThrowsAny(Of Exception)(Sub()
-                                           main.MyConnection = Activator.CreateInstance(main.MyConnection.GetType(), "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & main.myPath & ";Persist Security Info=False;")
-                                           main.MyConnection.Open()
+                                           Connect(main)
                                            Query(main, "Select * From HColors")
                                        End Sub)
     End Sub

@@ -14,7 +14,7 @@ Public Class ExportTests
         Dim export As Form6 = OpenExport()
         Assert.True(export.RadioButtonB2.Checked)
         Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), export.PathBox1.Text)
-        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"), "out")).FullName
+        Dim folder As String = NewTempFolder()
         export.RadioButtonB3.Checked = True
         export.WidthBoxF1.Text = "10"
         export.HeightBoxF1.Text = "8"

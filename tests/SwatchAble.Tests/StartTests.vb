@@ -20,7 +20,7 @@ Public Class StartTests
         Assert.Same(MyProject.Forms.Form1, appBase.GetProperty("MainForm", hidden).GetValue(MyProject.Application))
 
         ' Run as a user runs it: today is past 2012-08-01, so Form1_Load ends it before it makes its folders.
-        Dim configHome As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim configHome As String = NewTempFolder()
         Assert.Equal(0, RunChild(GetType(Form1).Assembly.Location, configHome))
         Assert.False(Directory.Exists(Path.Combine(configHome, "BelteZo")))
     End Sub

@@ -29,7 +29,7 @@ Module Ui
     ''' Form1_Load makes; returns that folder.
     ''' </summary>
     Function NewAppFolder() As String
-        Dim root As String = Path.Combine(Path.GetTempPath(), "swatchable-" & Guid.NewGuid().ToString("N"))
+        Dim root As String = NewTempFolder()
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", root)
         Return Directory.CreateDirectory(Path.Combine(root, "BelteZo", "SwatchAble")).FullName
     End Function
@@ -52,10 +52,19 @@ Module Ui
         Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         If withData Then
             File.Copy(DataFile, main.myPath)
-            main.MyConnection = Activator.CreateInstance(GetType(Form1).GetField("MyConnection").FieldType, "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & main.myPath & ";Persist Security Info=False;")
-            main.MyConnection.Open()
+            Connect(main)
         End If
         Return main
+    End Function
+
+    ''' <summary>Opens Form1.MyConnection on myPath with Form1_Load's connection string.</summary>
+    Sub Connect(ByVal main As Form1)
+        main.MyConnection = Activator.CreateInstance(GetType(Form1).GetField("MyConnection").FieldType, "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & main.myPath & ";Persist Security Info=False;")
+        main.MyConnection.Open()
+    End Sub
+
+    Function NewTempFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "swatchable-" & Guid.NewGuid().ToString("N"))).FullName
     End Function
 
     ''' <summary>One tick of a form's timer, as its interval would give.</summary>
