@@ -266,7 +266,7 @@ Partial Public Class Form1
     Function HTMLColor(ByVal h As String) As Color
         ' Any existing '#' is removed first, so "FF8000" and "#FF8000" both become "#FF8000".
         h = "#" & Replace(h, "#", "")
-        Return ColorTranslator.FromHtml(h)
+        Return Color.FromArgb(ColorTranslator.FromHtml(h).ToArgb())
     End Function
 
     Private Sub ListView2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView2.SelectedIndexChanged

@@ -18,12 +18,15 @@ Public Class ColorsTests
 
     <Fact>
     Public Sub AddButtonPutsThePickedColourInTheColorsWindow()
-        AddColors("FF8000")
+        ' 00FF00 has a name (Lime); its row still reads its hex code.
+        AddColors("FF8000", "00FF00")
         Dim colors As Form5 = MyProject.Forms.Form5
         Assert.True(colors.Visible)
+        Dim named As ListViewItem = colors.ListView2.Items(1)
+        Assert.Equal({"00FF00", "0, 255, 0", "120.00, 100.00, 100.00"}, {named.SubItems(1).Text, named.SubItems(2).Text, named.SubItems(3).Text})
         Dim row As ListViewItem = colors.ListView2.Items(0)
         Assert.Equal({"FF8000", "255, 128, 0", "30.12, 100.00, 100.00"}, {row.SubItems(1).Text, row.SubItems(2).Text, row.SubItems(3).Text})
-        Assert.Equal("1", colors.NumBox2.Text)
+        Assert.Equal("2", colors.NumBox2.Text)
         Dim swatch As New Bitmap(colors.ImageList2.Images(row.ImageIndex))
         Assert.Equal(New Size(52, 24), swatch.Size)
         Assert.Equal(Color.FromArgb(255, 128, 0).ToArgb(), swatch.GetPixel(26, 12).ToArgb())

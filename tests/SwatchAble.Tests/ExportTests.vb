@@ -3,7 +3,7 @@ Public Class ExportTests
     Inherits UiTest
 
     Private Shared Function OpenExport() As Form6
-        Dim main As Form1 = ColorsTests.AddColors("FF8000", "0080FF")
+        Dim main As Form1 = ColorsTests.AddColors("FF8000", "0080FF", "FFFFFF")
         Tick(main.MenuItems1)
         main.ExportToolStripMenuItem.PerformClick()
         Return MyProject.Forms.Form6
@@ -26,9 +26,9 @@ Public Class ExportTests
         Assert.True(export.OkayButton1.Enabled)
 
         export.OkayButton1.PerformClick()
-        Pump(Function() export.ToolStripProgressBar1.Value = 2)
-        Assert.Equal({"0080FF.png", "FF8000.png"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
-        For Each hex As String In {"FF8000", "0080FF"}
+        Pump(Function() export.ToolStripProgressBar1.Value = 3)
+        Assert.Equal({"0080FF.png", "FF8000.png", "FFFFFF.png"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+        For Each hex As String In {"FF8000", "0080FF", "FFFFFF"}
             Using swatch As New Bitmap(Path.Combine(folder, hex & ".png"))
                 Assert.Equal(New Size(10, 8), swatch.Size)
                 Assert.Equal(ColorTranslator.FromHtml("#" & hex).ToArgb(), swatch.GetPixel(9, 7).ToArgb())
