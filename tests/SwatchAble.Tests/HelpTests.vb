@@ -17,6 +17,12 @@ Public Class HelpTests
 
     <Fact>
     Public Sub WebLinksAskFirstUnlessSet001()
+        ' xdg-open hands the address to the program that BROWSER names: here a script that writes it down.
+        Dim handed As String = Path.Combine(NewTempFolder(), "handed.txt")
+        Dim browser As String = Path.Combine(NewTempFolder(), "browser.sh")
+        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & handed & """" & vbLf)
+        Assert.Equal(0, Interaction.Shell("chmod +x " & browser, AppWinStyle.Hide, True))
+        Environment.SetEnvironmentVariable("BROWSER", browser)
         Dim main As Form1 = Start(False)
         For Each link As ToolStripMenuItem In {main.MyAppsWebsiteToolStripMenuItem, main.UsersGuideToolStripMenuItem, main.VersionHistoryToolStripMenuItem, main.SupportToolStripMenuItem, main.DownloadDataFileToolStripMenuItem}
             LastDialog = Nothing
@@ -24,6 +30,10 @@ Public Class HelpTests
             link.PerformClick()
             Assert.Equal("Accessing the web", LastDialog)
         Next
+        set001 = "1"
+        main.VersionHistoryToolStripMenuItem.PerformClick()
+        Pump(Function() File.Exists(handed))
+        Assert.Equal("http://www.developer.example/swatchable.php#history" & vbLf, File.ReadAllText(handed))
     End Sub
 
 End Class

@@ -6,7 +6,10 @@ Public Class StartTests
         Dim info As New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False}
         info.EnvironmentVariables("XDG_CONFIG_HOME") = configHome
         info.EnvironmentVariables("MONO_IOMAP") = "all"
-        Using child As Process = Process.Start(info)
+        ' Off Windows SwatchAble's stand-in hides System's Process from this project, so it is reached by its type.
+        Using child As Object = Activator.CreateInstance(GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process"))
+            child.StartInfo = info
+            child.Start()
             Assert.True(child.WaitForExit(60000))
             Return child.ExitCode
         End Using
