@@ -9,9 +9,8 @@ Namespace Global.System.Diagnostics
         Private Shared ReadOnly SystemProcess As Type = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process")
 
         Public Shared Sub Start(ByVal fileName As String)
-            Dim browser As Object = Activator.CreateInstance(SystemProcess)
-            browser.StartInfo = New ProcessStartInfo("xdg-open", """" & fileName & """") With {.UseShellExecute = False}
-            browser.Start()
+            Dim xdgOpen As New ProcessStartInfo("xdg-open", """" & fileName & """") With {.UseShellExecute = False}
+            SystemProcess.GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {xdgOpen})
         End Sub
 
         Public Shared Function GetCurrentProcess() As Object
