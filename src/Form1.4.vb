@@ -205,7 +205,7 @@ Partial Public Class Form1
 
                 Dim TSec1 As String = TSecsBox1.Text
                 Dim sNAme1 As String = NameBoxF1.Text
-                Dim ix As Integer
+                Dim ix As Integer?
 
                 For i = 0 To ListView1.Items.Count - 1
                     ' The row is matched by TSecs, the same key used in the database delete, not

@@ -349,7 +349,7 @@ Public Class Form4
     ''' </summary>
     Private Sub OkayButton1_Click(sender As Object, e As System.EventArgs) Handles OkayButton1.Click
 
-        Dim xindexfound As Integer
+        Dim xindexfound As Integer?
         Try
             Dim xntsecs1 As String = Form1.TSecsBox1.Text
             Dim xntext1 As String = NameBoxF1.Text
@@ -371,7 +371,7 @@ Public Class Form4
             End If
 
             'update list
-            Form1.ListView1.Items(xindexfound).SubItems(0).Text = xntext1
+            Form1.ListView1.Items(xindexfound.Value).SubItems(0).Text = xntext1
             Form1.SwatchSave2()
             Form1.SwatchLoad()
             Form1.SwatchMenu()

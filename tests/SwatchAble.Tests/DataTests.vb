@@ -195,6 +195,17 @@ Public Class DataTests
         Assert.Contains("<cName>Tangerines</cName>", File.ReadAllText(main.settingsxml1))
         Assert.Equal("Tangerines", main.SwatchToolStripMenuItem.DropDownItems(0).Text)
         Assert.Equal(3, Query(main, "Select * From HColors").Rows.Count)
+
+        ' When no collection holds the shown key, none is renamed in its place.
+        main.TSecsBox1.Text = "0"
+        Raise(main.EditButton1, "Click")
+        renaming = MyProject.Forms.Form4
+        renaming.NameBoxF1.Text = "Limes"
+        Tick(renaming.ValidT1)
+        Answer(DialogResult.OK)
+        renaming.OkayButton1.PerformClick()
+        Assert.Contains("<cName>Tangerines</cName>", File.ReadAllText(main.settingsxml1))
+        Assert.DoesNotContain("Limes", File.ReadAllText(main.settingsxml1))
     End Sub
 
     <Fact>
@@ -204,6 +215,15 @@ Public Class DataTests
         Raise(main.DeleteButton1, "Click")
         Assert.Equal(3, Query(main, "Select * From HColors").Rows.Count)
 
+        ' When no collection holds the shown key, none is deleted in its place.
+        Dim key As String = main.TSecsBox1.Text
+        main.TSecsBox1.Text = "0"
+        Answer(DialogResult.Yes)
+        Answer(DialogResult.OK)
+        Raise(main.DeleteButton1, "Click")
+        Assert.Contains("<cName>Oranges</cName>", File.ReadAllText(main.settingsxml1))
+
+        main.TSecsBox1.Text = key
         Answer(DialogResult.Yes)
         Raise(main.DeleteButton1, "Click")
         Assert.Equal(0, Query(main, "Select * From HColors").Rows.Count)
