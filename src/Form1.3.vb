@@ -513,7 +513,7 @@ Partial Public Class Form1
             Catch fex As System.IO.FileLoadException
                 MsgBox(AppTitle + " cannot load the selected file.")
             Catch ex As Exception
-
+                MsgBox("An error has occurred: " & ex.Message)
             End Try
         End If
     End Sub

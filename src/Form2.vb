@@ -618,6 +618,8 @@ Public Class Form2
 
         Catch ex As Exception
             MsgBox("An error has occurred: " & ex.Message)
+            ' Thrown on, so RunWorkerCompleted takes its error branch and nothing can be saved.
+            Throw
         End Try
     End Sub
     ''' <summary>

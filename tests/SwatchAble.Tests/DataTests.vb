@@ -123,12 +123,28 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub AbortingAScanLeavesNothingToSave()
-        Dim scanner As Form2 = OpenPicture(Start(), 50)
+    Public Sub AnAbortedOrFailedScanLeavesNothingToSave()
+        Dim main As Form1 = Start()
+        Dim scanner As Form2 = OpenPicture(main, 50)
         scanner.ScanStartToolStripMenuItem.PerformClick()
         scanner.AbortButton1.PerformClick()
         Pump(Function() scanner.ScanStartToolStripMenuItem.Enabled)
         Assert.StartsWith("The process aborted by the user", scanner.ToolStripStatusLabel2.Text)
+        Tick(scanner.MenuItems1)
+        Assert.False(scanner.ScanSaveToolStripMenuItem.Enabled)
+        scanner.Close()
+
+        ' A file that is no picture opens no image; its scan fails and is not reported complete.
+        Dim broken As String = Path.Combine(NewTempFolder(), "broken.png")
+        File.WriteAllText(broken, "no picture")
+        PickFile(broken)
+        Answer(DialogResult.OK)
+        main.ScanOpenToolStripMenuItem.PerformClick()
+        scanner = MyProject.Forms.Form2
+        Answer(DialogResult.OK)
+        scanner.ScanStartToolStripMenuItem.PerformClick()
+        Pump(Function() scanner.ScanStartToolStripMenuItem.Enabled)
+        Assert.StartsWith("An error has occurred", scanner.ToolStripStatusLabel2.Text)
         Tick(scanner.MenuItems1)
         Assert.False(scanner.ScanSaveToolStripMenuItem.Enabled)
     End Sub
