@@ -421,10 +421,9 @@ Partial Public Class Form1
                 '   If this is Data58630.accdb, then
                 '       Copy the file
                 If NameOfTheFile = "Data58630.accdb" Then
-                    ' AllDialogs shows the Windows progress and overwrite dialogs. With DoNothing,
-                    ' a cancel returns normally instead of throwing, so the timer below starts
-                    ' either way and the file size alone decides success.
-                    My.Computer.FileSystem.CopyFile(strPathDB1, strPathDB2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                    ' AllDialogs shows the Windows progress and overwrite dialogs. A cancel throws,
+                    ' so the timer below starts only once the file has been copied.
+                    My.Computer.FileSystem.CopyFile(strPathDB1, strPathDB2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                     FileCopyT1.Enabled = True
                 Else
                     MsgBox("Please select a file whose name is Data58630.accdb")
@@ -433,13 +432,16 @@ Partial Public Class Form1
                 MsgBox(AppTitle + " cannot locate the selected file.")
             Catch fex As System.IO.FileLoadException
                 MsgBox(AppTitle + " cannot load the selected file.")
+            Catch cex As OperationCanceledException
             Catch ex As Exception
-
+                MsgBox("An error has occurred: " & ex.Message)
             End Try
         End If
     End Sub
 
     Private Sub FileCopyT1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileCopyT1.Tick
+        ' CopyFile has returned before the timer starts, so one check is enough.
+        FileCopyT1.Enabled = False
         Dim appdbpth As String
         ' This path must match the destination built in ToolStripStatusLabel4_Click, or the timer
         ' watches a different file from the one that was copied.
@@ -450,13 +452,13 @@ Partial Public Class Form1
         Dim info As New System.IO.FileInfo(appdbpth)
         Dim len = info.Length
 
-        ' The copy counts as done only once the file at the destination is at least 520000 bytes.
-        ' Below that, the timer keeps polling and the label is left unchanged.
+        ' The copy counts as done only when the file at the destination is at least 520000 bytes.
         If len >= 520000 Then
             ToolStripStatusLabel4.ForeColor = Color.FromArgb(0, 204, 0)
             ToolStripStatusLabel4.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
             ToolStripStatusLabel4.Text = "The date file has been successfully copied.  Please restart the application."
-            FileCopyT1.Enabled = False
+        Else
+            MsgBox(AppTitle + " cannot load the selected file.")
         End If
 
     End Sub
