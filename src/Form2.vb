@@ -217,7 +217,7 @@ Public Class Form2
         'Enable the Copy, Cut, Paste, and Select All commands in the form with the active control.
         If TypeOf Me.ActiveControl Is TextBox Then
             'Enable or disable Copy and Cut in the form with the active control.
-            If CType(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 If Not CType(Me.ActiveControl, TextBox).ReadOnly Then
@@ -257,7 +257,7 @@ Public Class Form2
             End If
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
             'Enable or disable Copy and Cut in the form with the active control.
-            If CType(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If CType(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 CutToolStripMenuItem.Enabled = True

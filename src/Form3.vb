@@ -172,9 +172,8 @@ Public Class Form3
 
         If TypeOf Me.ActiveControl Is TextBox Then
 
-            ' Copy and Cut need a selection of at least two characters; a single selected
-            ' character leaves them disabled.
-            If DirectCast(Me.ActiveControl, TextBox).SelectionLength > 1 = True Then
+            ' Copy and Cut need a selection of at least one character.
+            If DirectCast(Me.ActiveControl, TextBox).SelectionLength >= 1 = True Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
 
@@ -216,7 +215,7 @@ Public Class Form3
 
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
 
-            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength > 1 = True Then
+            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength >= 1 = True Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 CutToolStripMenuItem.Enabled = True

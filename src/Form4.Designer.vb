@@ -139,7 +139,7 @@ Partial Class Form4
         '
         Me.PasteToolStripMenuItem.Image = My.Resources.Resources.PasteHS
         Me.PasteToolStripMenuItem.Name = "PasteToolStripMenuItem"
-        Me.PasteToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.PasteToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
         Me.PasteToolStripMenuItem.Size = New System.Drawing.Size(162, 22)
         Me.PasteToolStripMenuItem.Text = "&Paste"
         '

@@ -176,7 +176,7 @@ Public Class Form4
         If TypeOf Me.ActiveControl Is TextBox Then
 
             'copy cut
-            If DirectCast(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            If DirectCast(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
 
@@ -221,7 +221,7 @@ Public Class Form4
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
 
             'copy cut
-            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 CutToolStripMenuItem.Enabled = True

@@ -248,9 +248,9 @@ Partial Public Class Form5
         ' Polls on each tick because the enabled state depends on focus, selection and clipboard
         ' contents, and none of these raise an event here.
         If TypeOf Me.ActiveControl Is TextBox Then
-            ' Copy and Cut are enabled only when more than one character is selected. A read-only
+            ' Copy and Cut are enabled only when at least one character is selected. A read-only
             ' TextBox allows Copy but not Cut or Paste.
-            If DirectCast(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            If DirectCast(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 If DirectCast(Me.ActiveControl, TextBox).ReadOnly = False Then
@@ -288,7 +288,7 @@ Partial Public Class Form5
                 SelectAllToolStripMenuItem1.Enabled = False
             End If
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
-            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 CutToolStripMenuItem.Enabled = True

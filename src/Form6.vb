@@ -159,7 +159,7 @@ Public Class Form6
     ''' </summary>
     Private Sub Timer0_Tick(sender As System.Object, e As System.EventArgs) Handles Timer0.Tick
         If TypeOf Me.ActiveControl Is TextBox Then
-            If DirectCast(Me.ActiveControl, TextBox).SelectionLength > 1 Then
+            If DirectCast(Me.ActiveControl, TextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 CutToolStripMenuItem.Enabled = True
@@ -185,7 +185,7 @@ Public Class Form6
                 SelectAllToolStripMenuItem1.Enabled = False
             End If
         ElseIf TypeOf Me.ActiveControl Is RichTextBox Then
-            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength > 1 Then
+            If DirectCast(Me.ActiveControl, RichTextBox).SelectionLength >= 1 Then
                 CopyToolStripMenuItem.Enabled = True
                 CopyToolStripMenuItem1.Enabled = True
                 CutToolStripMenuItem.Enabled = True
