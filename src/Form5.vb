@@ -81,14 +81,15 @@ Partial Public Class Form5
     Handles Me.FormClosed
         Form1.Form5Box1.Text = "0"
 
-        Form1.Form5HBox1.Text = ""
-
         ' Saves the geometry so the next Shown restores this position. FormClosed does not run
         ' when FormClosing cancels, so a cancelled close saves nothing.
         Form1.Form5LBox1.Text = Me.Left
         Form1.Form5TBox1.Text = Me.Top
         Form1.Form5WBox1.Text = Me.Width
         Form1.Form5HBox1.Text = Me.Height
+
+        ' Form5HBox1 is also the hidden flag, which reads empty once the window has closed.
+        Form1.Form5HBox1.Text = ""
 
         ' Stops the fade-in timer so a later tick cannot raise opacity again while the window
         ' fades out.
@@ -107,8 +108,8 @@ Partial Public Class Form5
     End Sub
 
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
-        ' These run before FormClosing, so they are already cleared if the user cancels the close
-        ' prompt.
+        ' These run before FormClosing, which marks the window open again if the user cancels the
+        ' close prompt.
         Form1.Form5Box1.Text = "0"
 
         Form1.Form5HBox1.Text = ""
@@ -131,6 +132,7 @@ Partial Public Class Form5
 
             If res = DialogResult.No Then
                 e.Cancel = True
+                Form1.Form5Box1.Text = "1"
             End If
 
         End If
@@ -343,9 +345,9 @@ Partial Public Class Form5
         If ListView2.Items.Count >= 1 Then
 
             Try
-                ' With no selection, SelectedItems(0) throws and the catch disables Delete. A
-                ' selected item's Index is never negative, so the Else branch only covers the
-                ' type's range.
+                ' With no selection, SelectedItems(0) throws and the catch disables Copy and
+                ' Delete. A selected item's Index is never negative, so the Else branch only
+                ' covers the type's range.
                 If ListView2.SelectedItems(0).Index >= 0 Then
                     CopyToolStripMenuItem2.Enabled = True
                     DeleteToolStripMenuItem.Enabled = True
@@ -354,6 +356,7 @@ Partial Public Class Form5
                     DeleteToolStripMenuItem.Enabled = False
                 End If
             Catch ex As Exception
+                CopyToolStripMenuItem2.Enabled = False
                 DeleteToolStripMenuItem.Enabled = False
             End Try
 
