@@ -548,11 +548,11 @@ Partial Public Class Form1
             ' FileMode.Create truncates an existing file before the new array is written.
             swatchStream = New FileStream(settingsxml1, FileMode.Create)
 
-            swatchSerial.Serialize(swatchStream, thisSwatch)
-            swatchStream.Close()
+            Using swatchStream
+                swatchSerial.Serialize(swatchStream, thisSwatch)
+            End Using
         Catch ex As Exception
-            ' If saving fails, the error is dropped silently and the item added to ListView1 stays
-            ' in the list even though the file was not updated.
+            MsgBox("An error has occurred: " & ex.Message)
             Exit Sub
         End Try
     End Sub

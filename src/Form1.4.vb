@@ -16,7 +16,6 @@ Partial Public Class Form1
 
     Sub SwatchSave2()
         Try
-            Dim fi As FileStream
             Dim i As New Integer
             Dim j As New Integer
             j = ListView1.Items.Count - 1
@@ -32,10 +31,11 @@ Partial Public Class Form1
             Next
             Dim ser As XmlSerializer = New XmlSerializer(GetType(cSwatch()))
             ' FileMode.Create truncates the file, so the whole list is written each time.
-            fi = New FileStream(settingsxml1, FileMode.Create)
-            ser.Serialize(fi, Swatch)
-            fi.Close()
+            Using fi As New FileStream(settingsxml1, FileMode.Create)
+                ser.Serialize(fi, Swatch)
+            End Using
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message)
         End Try
 
     End Sub
@@ -50,16 +50,15 @@ Partial Public Class Form1
             SwatchToolStripMenuItem.DropDownItems.Clear()
 
             Dim ser As XmlSerializer = New XmlSerializer(GetType(cSwatch()))
-            Dim fi As New FileStream(settingsxml1, FileMode.Open)
-            Dim cs() As cSwatch = CType(ser.Deserialize(fi), cSwatch())
+            Using fi As New FileStream(settingsxml1, FileMode.Open)
+                Dim cs() As cSwatch = CType(ser.Deserialize(fi), cSwatch())
 
-            Dim c As cSwatch
-            For Each c In cs
-                Dim DLItem As ListViewItem = ListView1.Items.Add(c.cName)
-                DLItem.SubItems.Add(c.cTSecs)
-            Next
-
-            fi.Close()
+                Dim c As cSwatch
+                For Each c In cs
+                    Dim DLItem As ListViewItem = ListView1.Items.Add(c.cName)
+                    DLItem.SubItems.Add(c.cTSecs)
+                Next
+            End Using
 
         Catch ex As Exception
             MsgBox("An error has occurred: " & ex.Message)
