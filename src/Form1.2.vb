@@ -70,6 +70,7 @@ Partial Public Class Form1
                 ToolStripStatusLabel4.Visible = False
                 ToolStripStatusLabel5.Visible = False
             Catch ex As Exception
+                If MyConnection IsNot Nothing Then MyConnection.Close()
                 ScanToolStripMenuItem.Enabled = False
                 ToolStripStatusLabel4.Visible = False
                 ToolStripStatusLabel5.Visible = True
@@ -131,7 +132,7 @@ Partial Public Class Form1
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         ListView2.Width = Me.Width - 16
         PictureBox1.Width = Me.Width - 16
-        ListView2.Height = Me.Height - 239
+        ListView2.Height = Me.Height - 209
     End Sub
 
     ''' <summary>

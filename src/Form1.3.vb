@@ -79,11 +79,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AboutMyAppToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMyAppToolStripMenuItem.Click
-        ' ShowDialog blocks until the dialog closes, so the position set below takes effect the
-        ' next time it is shown.
-        Startup1.ShowDialog()
+        ' ShowDialog blocks until the dialog closes, so the position is set before it.
         Startup1.Top = Me.Top + 100
         Startup1.Left = Me.Left + (Me.Width - Startup1.Width) / 2
+        Startup1.ShowDialog()
     End Sub
 
     ' Cut Text

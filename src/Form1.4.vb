@@ -89,6 +89,10 @@ Partial Public Class Form1
         DeleteButton1.Enabled = False
         TSecsBox1.Text = ""
 
+        ' Only the collection opened last stays checked.
+        For Each item As ToolStripMenuItem In SwatchToolStripMenuItem.DropDownItems
+            item.Checked = False
+        Next
         Dim x As New ToolStripMenuItem
         x = CType(sender, ToolStripMenuItem)
         x.Checked = True
@@ -126,6 +130,11 @@ Partial Public Class Form1
                     ListView2.Items.Add(" ").BackColor = Me.HTMLColor(cc)
                 Next
 
+                ToolStripStatusLabel1.Visible = True
+                ToolStripStatusLabel1.Text = NumFormat(ListView2.Items.Count) & " colors"
+                EditButton1.Enabled = True
+                DeleteButton1.Enabled = True
+                TSecsBox1.Text = CTSecs
             Else
                 Me.Cursor = Cursors.Default
                 MsgBox("An error has occurred.")
@@ -145,14 +154,9 @@ Partial Public Class Form1
             DeleteButton1.Enabled = False
             TSecsBox1.Text = ""
         Finally
-            ' This block runs after every path above, so these values are what the form shows once
-            ' the handler returns.
+            ' This block runs after every path above; the count and the buttons are shown only
+            ' after a collection has been read.
             Me.Cursor = Cursors.Default
-            ToolStripStatusLabel1.Visible = True
-            ToolStripStatusLabel1.Text = NumFormat(ListView2.Items.Count) & " colors"
-            EditButton1.Enabled = True
-            DeleteButton1.Enabled = True
-            TSecsBox1.Text = CTSecs
         End Try
 
     End Sub
@@ -414,7 +418,7 @@ Partial Public Class Form1
             Form5.Show()
         End If
 
-        Dim bmImage As New Bitmap(52, 24)
+        Dim bmImage As Bitmap
         Dim SelItem As Integer = ListView2.SelectedItems(0).Index
         Dim myColor As Color = ListView2.Items(SelItem).BackColor
         bmImage = RectFrame(52, 24, myColor, 0, InterpolationMode.HighQualityBicubic)
@@ -452,6 +456,8 @@ Partial Public Class Form1
         gr.Clear(c)
         gr.InterpolationMode = Quality
         gr.DrawImage(bmp, rDraw)
+        gr.Dispose()
+        bmp.Dispose()
         Return outBitmap
     End Function
 

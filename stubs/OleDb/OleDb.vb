@@ -18,6 +18,10 @@ Namespace Global.System.Data.OleDb
         Public Sub Open()
             Sqlite.Open()
         End Sub
+
+        Public Sub Close()
+            Sqlite.Close()
+        End Sub
     End Class
 
     Public Class OleDbCommand
