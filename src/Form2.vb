@@ -332,7 +332,8 @@ Public Class Form2
         HeightBoxF1.Text = image1.Height
         ' Sizing the box to the image lets Panel1's AutoScroll scroll pictures larger than the
         ' window.
-        PictureBox1.Image = image1
+        ' The box shows a copy, so the scan can read image1 while the box paints.
+        PictureBox1.Image = New System.Drawing.Bitmap(image1)
         PictureBox1.Width = image1.Width
         PictureBox1.Height = image1.Height
     End Sub
@@ -373,6 +374,7 @@ Public Class Form2
         Thumbnail.InterpolationMode =
         Drawing.Drawing2D.InterpolationMode.NearestNeighbor
         Thumbnail.DrawImage(Source, NewSize)
+        Thumbnail.Dispose()
         Return (Destination)
     End Function 'Rescale
     ''' <summary>
@@ -381,7 +383,10 @@ Public Class Form2
     ''' round-half-to-even rules: 333 * 0.5 = 166.5 becomes 166.
     ''' </summary>
     Public Sub ScaleImage(ByVal img As System.Drawing.Image, ByVal Rate As Double)
+        Dim OldImage As Image = PictureBox1.Image
         PictureBox1.Image = Rescale(img, img.Width * Rate, img.Height * Rate)
+        ' The box never shows image1 itself, so the picture it showed before is released.
+        If OldImage IsNot Nothing Then OldImage.Dispose()
     End Sub
     ''' <summary>
     ''' Clears every zoom check mark so the caller can then check exactly one.
@@ -601,6 +606,7 @@ Public Class Form2
                         e.Cancel = True
                         ' Leaving with e.Cancel set makes RunWorkerCompleted take its Cancelled
                         ' branch. Colours found so far stay in ListBox1.
+                        x.Dispose()
                         Exit Sub
                     Else
                         ' Calculate values here..
@@ -615,6 +621,7 @@ Public Class Form2
                     End If
                 Next yPos
             Next xPos
+            x.Dispose()
 
         Catch ex As Exception
             MsgBox("An error has occurred: " & ex.Message)
@@ -726,10 +733,9 @@ Public Class Form2
     'Function to convert Color to Hex
     Public Function GetHexColor(ByVal c As Color) As String
         ' ToArgb puts alpha in the top byte, and Right keeps only the RGB digits, so opaque black
-        ' FF000000 gives "000000". Hex omits leading zeros, so a pixel with alpha 0 and red below
-        ' hex 10 gives fewer than six digits and returns "Undetermined"; transparent black 0 is
-        ' one example.
-        Dim i As Integer = Convert.ToInt32(c.ToArgb())
+        ' FF000000 gives "000000". Alpha is set to FF first, so a transparent pixel keeps its
+        ' leading zeros too: transparent black gives "000000".
+        Dim i As Integer = Convert.ToInt32(c.ToArgb() Or &HFF000000)
         Dim strHex As String = Microsoft.VisualBasic.Right(Hex(i), 6)
         If Len(strHex) < 6 Then Return "Undetermined"
         Return strHex

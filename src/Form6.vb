@@ -372,6 +372,7 @@ Public Class Form6
                 Else
                     BitMap1.Save(SelectedImage, System.Drawing.Imaging.ImageFormat.Png)
                 End If
+                BitMap1.Dispose()
 
                 'update Progressbar
                 ToolStripProgressBar1.Value = ni + 1
