@@ -776,20 +776,22 @@ Public Class Form2
                     createCommand.Parameters.AddWithValue("?", TSecs)
                     createCommand.Parameters.AddWithValue("?", ListBox1.Items(xColorFile))
                     createCommand.ExecuteNonQuery()
+                    createCommand.Dispose()
                 Next xColorFile
                 Form1.SwatchSave(TSecs, n0)
                 Form1.SwatchLoad()
                 Form1.SwatchMenu()
+                ToolStripStatusLabel3.Visible = True
+                ToolStripStatusLabel3.Text = "Saved..."
+                LabelT3.Enabled = True
+                Me.Close()
             Catch ex As Exception
                 MsgBox("An error has occurred: " & ex.Message)
             End Try
         Finally
-            ' Runs after success or error, so the form is re-enabled and closed either way.
-            ToolStripStatusLabel3.Visible = True
-            ToolStripStatusLabel3.Text = "Saved..."
-            LabelT3.Enabled = True
+            ' Runs after success or error, so the form is re-enabled either way; after an error it
+            ' stays open with its colours.
             Me.Enabled = True
-            Me.Close()
         End Try
     End Sub
 

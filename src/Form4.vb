@@ -376,14 +376,14 @@ Public Class Form4
             Form1.SwatchLoad()
             Form1.SwatchMenu()
             Form1.NameBoxF1.Text = xntext1
+            Form1.ToolStripStatusLabel2.Visible = True   'show 'renamed' message
+            Form1.StatusT2.Enabled = True
 
         Catch ex As Exception
             MsgBox("An error has occurred: " & ex.Message)
         Finally
-            ' The Finally block always runs, even after the early Exit Sub or an exception. The
-            ' dialog therefore always closes and the main form's status message is always shown.
-            Form1.ToolStripStatusLabel2.Visible = True   'show 'renamed' message
-            Form1.StatusT2.Enabled = True
+            ' The Finally block always runs, even after the early Exit Sub or an exception, so the
+            ' dialog always closes; the main form's status message is shown only after a rename.
             Me.Close()
         End Try
 

@@ -40,6 +40,10 @@ Namespace Global.System.Data.OleDb
         Public Function ExecuteNonQuery() As Integer
             Return Sqlite.ExecuteNonQuery()
         End Function
+
+        Public Sub Dispose()
+            Sqlite.Dispose()
+        End Sub
     End Class
 
     Public Class OleDbParameterCollection
