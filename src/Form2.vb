@@ -805,20 +805,21 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Date and time fields are joined without padding, followed by three digits from
-    ''' Environment.TickCount. Example: a tick count of 5123456 adds "456", and a tick count of 42
-    ''' adds "042".
+    ''' Date and time fields are joined with two digits each, followed by three digits from
+    ''' Environment.TickCount kept positive. Example: a tick count of 5123456 adds "456", and a tick
+    ''' count of 42 adds "042".
     ''' </summary>
     Public Function GetTSecs() As String
-        Dim sTime As Long = Environment.TickCount
+        Dim sTime As Long = Environment.TickCount And Integer.MaxValue
         Dim Current As DateTime = DateTime.Now
         Dim cSec As String = CStr(Microsoft.VisualBasic.Right(CStr(sTime), 3))
+        Dim cTime As String = Current.Year & Format(Current.Month, "00") & Format(Current.Day, "00") & Format(Current.Hour, "00") & Format(Current.Minute, "00") & Format(Current.Second, "00")
 
         If sTime < 100 Then
-            Return Current.Year & Current.Month & Current.Day & Current.Hour & Current.Minute & Current.Second & "0" & sTime
+            Return cTime & Format(sTime, "000")
 
         Else
-            Return Current.Year & Current.Month & Current.Day & Current.Hour & Current.Minute & Current.Second & cSec
+            Return cTime & cSec
 
         End If
     End Function

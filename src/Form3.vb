@@ -330,21 +330,20 @@ Public Class Form3
 
 #Region "UniqueMark"
     ''' <summary>
-    ''' Joins the date and time parts without zero padding, then adds the last three digits of
-    ''' TickCount. Because nothing is padded, month 1 day 12 and month 11 day 2 both give "112".
-    ''' Below 100 the count is written after a "0", so 42 gives "042" but 5 gives "05".
+    ''' Joins the date and time parts with two digits each, then adds the last three digits of
+    ''' TickCount, kept positive. Below 100 the count is padded to three digits, so 5 gives "005".
     ''' </summary>
     Function GetTSecs() As String
         Dim Tsecs As Long
         Dim Tdaysecs As DateTime
-        Tsecs = Environment.TickCount
+        Tsecs = Environment.TickCount And Integer.MaxValue
         Tdaysecs = DateTime.Now
         If Tsecs < 100 Then
-            Return Tdaysecs.Year & Tdaysecs.Month & Tdaysecs.Day & Tdaysecs.Hour &
-            Tdaysecs.Minute & Tdaysecs.Second & "0" & Tsecs
+            Return Tdaysecs.Year & Format(Tdaysecs.Month, "00") & Format(Tdaysecs.Day, "00") & Format(Tdaysecs.Hour, "00") &
+            Format(Tdaysecs.Minute, "00") & Format(Tdaysecs.Second, "00") & Format(Tsecs, "000")
         Else
-            Return Tdaysecs.Year & Tdaysecs.Month & Tdaysecs.Day & Tdaysecs.Hour &
-            Tdaysecs.Minute & Tdaysecs.Second & Strings.Right(CStr(Tsecs), 3)
+            Return Tdaysecs.Year & Format(Tdaysecs.Month, "00") & Format(Tdaysecs.Day, "00") & Format(Tdaysecs.Hour, "00") &
+            Format(Tdaysecs.Minute, "00") & Format(Tdaysecs.Second, "00") & Strings.Right(CStr(Tsecs), 3)
         End If
     End Function
 #End Region

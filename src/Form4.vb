@@ -392,24 +392,22 @@ Public Class Form4
     'get timestamp
     Public Function GetTSecs() As String
 
-        ' Builds a string from the date and time fields and the low digits of
-        ' Environment.TickCount. The fields are not zero-padded, so the length of the result
-        ' varies.
-        Dim xnow1 As Long = Environment.TickCount
+        ' Builds a string from the date and time fields, two digits each, and the low digits of
+        ' Environment.TickCount, kept positive.
+        Dim xnow1 As Long = Environment.TickCount And Integer.MaxValue
         Dim timeDisplay1 As Date = DateTime.Now
 
-        ' Below 100 the tick count has fewer than three digits, so it is given a leading "0". For
-        ' example, 42 becomes "042".
+        ' Below 100 the tick count has fewer than three digits, so it is padded. For example, 42
+        ' becomes "042" and 5 becomes "005".
         If xnow1 < 100 Then
             Dim xtsecs1 As String
             Dim xtyear1 As String = timeDisplay1.Year
-            Dim xtmonth1 As String = timeDisplay1.Month
-            Dim xtday1 As String = timeDisplay1.Day
-            Dim xthour1 As String = timeDisplay1.Hour
-            Dim xtminute1 As String = timeDisplay1.Minute
-            Dim xtsecond1 As String = timeDisplay1.Second
-            Dim xtms1 As String = "0"
-            xtms1 = xtms1 & xnow1
+            Dim xtmonth1 As String = Format(timeDisplay1.Month, "00")
+            Dim xtday1 As String = Format(timeDisplay1.Day, "00")
+            Dim xthour1 As String = Format(timeDisplay1.Hour, "00")
+            Dim xtminute1 As String = Format(timeDisplay1.Minute, "00")
+            Dim xtsecond1 As String = Format(timeDisplay1.Second, "00")
+            Dim xtms1 As String = Format(xnow1, "000")
             xtsecs1 = xtyear1 & xtmonth1 & xtday1 & xthour1 & xtminute1 & xtsecond1 & xtms1
             Return xtsecs1
         Else
@@ -417,11 +415,11 @@ Public Class Form4
             ' Keeps the last three digits of the tick count. For example, 123456 gives "456".
             Dim xtmicro1 As String = Microsoft.VisualBasic.Right(xnow1, 3)
             Dim xtyear1 As String = timeDisplay1.Year
-            Dim xtmonth1 As String = timeDisplay1.Month
-            Dim xtday1 As String = timeDisplay1.Day
-            Dim xthour1 As String = timeDisplay1.Hour
-            Dim xtminute1 As String = timeDisplay1.Minute
-            Dim xtsecond1 As String = timeDisplay1.Second
+            Dim xtmonth1 As String = Format(timeDisplay1.Month, "00")
+            Dim xtday1 As String = Format(timeDisplay1.Day, "00")
+            Dim xthour1 As String = Format(timeDisplay1.Hour, "00")
+            Dim xtminute1 As String = Format(timeDisplay1.Minute, "00")
+            Dim xtsecond1 As String = Format(timeDisplay1.Second, "00")
             xtsecs1 = xtyear1 & xtmonth1 & xtday1 & xthour1 & xtminute1 & xtsecond1 & xtmicro1
             Return xtsecs1
         End If
