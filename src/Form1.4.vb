@@ -244,13 +244,12 @@ Partial Public Class Form1
                     ToolStripStatusLabel1.Text = ""
                     EditButton1.Enabled = False
                     DeleteButton1.Enabled = False
+                    ToolStripStatusLabel3.Visible = True
+                    StatusT3.Enabled = True
                 End If
 
             Catch ex As Exception
                 MsgBox("An error has occurred: " & ex.Message)
-            Finally
-                ToolStripStatusLabel3.Visible = True
-                StatusT3.Enabled = True
             End Try
 
         End If
