@@ -198,7 +198,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub QuitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         ' Stops the fade-in so it cannot raise opacity during the fade-out.
         TimerO.Enabled = False
         Dim i As Integer = 100

@@ -75,7 +75,7 @@ Partial Public Class Form5
         Me.TopMost = False
     End Sub
 
-    Private Sub Form2_FormClosed( _
+    Private Sub Form5_FormClosed( _
     ByVal sender As Object, _
     ByVal e As System.Windows.Forms.FormClosedEventArgs) _
     Handles Me.FormClosed
@@ -117,7 +117,7 @@ Partial Public Class Form5
         Me.Close()
     End Sub
 
-    Private Sub Form2_FormClosing( _
+    Private Sub Form5_FormClosing( _
     ByVal sender As Object, _
     ByVal e As System.Windows.Forms.FormClosingEventArgs) _
     Handles Me.FormClosing
@@ -149,7 +149,7 @@ Partial Public Class Form5
             TimerO.Enabled = False
         End If
     End Sub
-    Private Sub Form2_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Form5_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         ListView2.Width = Me.Width - 16
         ListView2.Height = Me.Height - 125
         Label1.Top = Me.Height - 85

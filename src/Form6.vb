@@ -467,7 +467,7 @@ Public Class Form6
         WidthBoxF1.ScrollToCaret()
     End Sub
 
-    Private Sub WidthBoxF1b_TextChanged(sender As System.Object, e As System.EventArgs) Handles WidthBoxF1.TextChanged
+    Private Sub WidthBoxF1_TextChanged(sender As System.Object, e As System.EventArgs) Handles WidthBoxF1.TextChanged
         If TextchangeFlagZ1 = False Then
             'Grow Table and record undo sequence
             TextPossitionZ1 = TextPossitionZ1 + 1
@@ -516,7 +516,7 @@ Public Class Form6
         HeightBoxF1.ScrollToCaret()
     End Sub
 
-    Private Sub HeightBoxF1b_TextChanged(sender As System.Object, e As System.EventArgs) Handles HeightBoxF1.TextChanged
+    Private Sub HeightBoxF1_TextChanged(sender As System.Object, e As System.EventArgs) Handles HeightBoxF1.TextChanged
         If TextchangeFlagZ2 = False Then
             'Grow Table and record undo sequence
             TextPossitionZ2 = TextPossitionZ2 + 1
