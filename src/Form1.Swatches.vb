@@ -192,7 +192,7 @@ Partial Public Class Form1
 
         ' When set007 is "1", the deletion goes ahead whatever answer is given in the dialog
         ' below.
-        If B02_Read.set007 = "1" Then
+        If SettingsFile.set007 = "1" Then
             Test001 = True
         End If
 
@@ -359,7 +359,7 @@ Partial Public Class Form1
 
     Private Sub ColorsDeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorsDeleteToolStripMenuItem.Click
         ' A set009 of "1" removes without asking.
-        If B02_Read.set009 <> "1" Then
+        If SettingsFile.set009 <> "1" Then
             If System.Windows.Forms.MessageBox.Show("Delete the selected color?", "Confirm Closing", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
             Else
                 Try
@@ -378,7 +378,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ColorsClearToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorsClearToolStripMenuItem.Click
-        If B02_Read.set009 <> "1" Then
+        If SettingsFile.set009 <> "1" Then
             If System.Windows.Forms.MessageBox.Show("Clear the color list?", "Confirm Closing", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
             Else
                 Form5.ListView2.Items.Clear()
@@ -536,23 +536,23 @@ Partial Public Class Form1
             End If
 
             ' set004 picks one of four radio buttons; any other value falls back to the second.
-            If B02_Read.set004 = "1" Then
+            If SettingsFile.set004 = "1" Then
                 Form6.RadioButtonB1.Checked = True
-            ElseIf B02_Read.set004 = "2" Then
+            ElseIf SettingsFile.set004 = "2" Then
                 Form6.RadioButtonB2.Checked = True
-            ElseIf B02_Read.set004 = "3" Then
+            ElseIf SettingsFile.set004 = "3" Then
                 Form6.RadioButtonB3.Checked = True
-            ElseIf B02_Read.set004 = "4" Then
+            ElseIf SettingsFile.set004 = "4" Then
                 Form6.RadioButtonB4.Checked = True
             Else
                 Form6.RadioButtonB2.Checked = True
             End If
 
             ' An empty or "0" path means the desktop is used.
-            If B02_Read.set003 = "" Or B02_Read.set003 = "0" Then
+            If SettingsFile.set003 = "" Or SettingsFile.set003 = "0" Then
                 Form6.PathBox1.Text = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
             Else
-                Form6.PathBox1.Text = B02_Read.set003
+                Form6.PathBox1.Text = SettingsFile.set003
             End If
 
         End If

@@ -717,7 +717,7 @@ Public Class Form2
             Dim uniqueColorsCount As Long = ListBox1.Items.Count
             ' Sorting happens only after the scan, and only when set006 is "1". The hex strings
             ' are sorted as text.
-            If B02_Read.set006 = "1" Then
+            If SettingsFile.set006 = "1" Then
                 ListBox1.Sorted = True
             End If
             xIsRunning = False

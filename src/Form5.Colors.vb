@@ -2,9 +2,9 @@ Partial Public Class Form5
     Inherits System.Windows.Forms.Form
 
     Private Sub DeleteAllColorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteAllColorsToolStripMenuItem.Click
-        ' The confirmation dialog appears unless B02_Read.set015 is exactly the string "1". With
+        ' The confirmation dialog appears unless SettingsFile.set015 is exactly the string "1". With
         ' "1" the list is cleared at once; any other value, including an empty one, asks first.
-        If B02_Read.set015 <> "1" Then
+        If SettingsFile.set015 <> "1" Then
             ' Only an explicit No leaves the list alone. The dialog offers only Yes and No, so
             ' reaching the next line means the user chose Yes.
             If MessageBox.Show("Clear the color list?", "Confirm Closing", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub

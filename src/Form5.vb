@@ -123,7 +123,7 @@ Partial Public Class Form5
     Handles Me.FormClosing
         ' Asks only while at least one color is listed and setting set008 is not "1". Answering No
         ' keeps the window open.
-        If ListView2.Items.Count >= 1 AndAlso B02_Read.set008 <> "1" Then
+        If ListView2.Items.Count >= 1 AndAlso SettingsFile.set008 <> "1" Then
             Dim res As DialogResult
             res = MessageBox.Show("Close the window although there is one or more colors listed?", _
                                        "Confirm Closing", _
@@ -383,7 +383,7 @@ Partial Public Class Form5
 
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
         ' Setting set015 = "1" skips the confirmation.
-        If B02_Read.set015 <> "1" Then
+        If SettingsFile.set015 <> "1" Then
             Dim res As DialogResult
             res = MessageBox.Show("Delete the selected color?", _
                                        "Confirm Closing", _

@@ -1,7 +1,7 @@
 Imports System.Xml
 
 ''' <summary>
-''' Help > Preferences: one control per setting the code reads, filled from B02_Read. OK writes
+''' Help > Preferences: one control per setting the code reads, filled from SettingsFile. OK writes
 ''' them into the settings file and reads them back; Cancel closes without saving. While it is open
 ''' Form1 is disabled and its FormPBox1 reads "1".
 ''' </summary>
@@ -12,19 +12,19 @@ Public Class Preferences1
         Me.TopMost = True
         Form1.FormPBox1.Text = "1"
 
-        CheckBox001.Checked = B02_Read.set001 = "1"
-        PathBox002.Text = B02_Read.set002
-        PathBox003.Text = B02_Read.set003
+        CheckBox001.Checked = SettingsFile.set001 = "1"
+        PathBox002.Text = SettingsFile.set002
+        PathBox003.Text = SettingsFile.set003
         ' Any value but 1 to 4 exports as the second format, so it shows as that one here.
-        Dim xFormat As Integer = Array.IndexOf({"1", "2", "3", "4"}, B02_Read.set004)
+        Dim xFormat As Integer = Array.IndexOf({"1", "2", "3", "4"}, SettingsFile.set004)
         FormatBox004.SelectedIndex = If(xFormat < 0, 1, xFormat)
-        CheckBox005.Checked = B02_Read.set005 = "1"
-        CheckBox006.Checked = B02_Read.set006 = "1"
-        CheckBox007.Checked = B02_Read.set007 = "1"
-        CheckBox008.Checked = B02_Read.set008 = "1"
-        CheckBox009.Checked = B02_Read.set009 = "1"
-        CheckBox010.Checked = B02_Read.set010 = "1"
-        CheckBox015.Checked = B02_Read.set015 = "1"
+        CheckBox005.Checked = SettingsFile.set005 = "1"
+        CheckBox006.Checked = SettingsFile.set006 = "1"
+        CheckBox007.Checked = SettingsFile.set007 = "1"
+        CheckBox008.Checked = SettingsFile.set008 = "1"
+        CheckBox009.Checked = SettingsFile.set009 = "1"
+        CheckBox010.Checked = SettingsFile.set010 = "1"
+        CheckBox015.Checked = SettingsFile.set015 = "1"
     End Sub
 
     Private Sub Preferences1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

@@ -5,7 +5,7 @@ Imports System.Xml
 ''' The settings the forms read, kept in settings.txt (XML, root Data) in the app folder beside
 ''' Swatch.xml and the data file.
 ''' </summary>
-Module B02_Read
+Module SettingsFile
 
     Public set001, set002, set003, set004, set005, set006, set007, set008, set009, set010, set015 As String
     ''' <summary>The main window's left, top, width and height (WinLeft, WinTop, WinWidth, WinHeight).</summary>
