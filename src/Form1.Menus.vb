@@ -12,8 +12,7 @@ Partial Public Class Form1
         If set001 = "1" Then
             System.Diagnostics.Process.Start("http://www.developer.example/swatchable/usersguide.php")
         Else
-            Dim ans As DialogResult = MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If ans = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 System.Diagnostics.Process.Start("http://www.developer.example/swatchable/usersguide.php")
             End If
         End If
@@ -23,8 +22,7 @@ Partial Public Class Form1
         If set001 = "1" Then
             System.Diagnostics.Process.Start("http://www.developer.example/swatchable.php#history")
         Else
-            Dim ans As DialogResult = MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If ans = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 System.Diagnostics.Process.Start("http://www.developer.example/swatchable.php#history")
             End If
         End If
@@ -34,8 +32,7 @@ Partial Public Class Form1
         If set001 = "1" Then
             System.Diagnostics.Process.Start("http://support.developer.example/?p=2582")
         Else
-            Dim ans As DialogResult = MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If ans = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show("Access developer's web site?", "Accessing the web", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 System.Diagnostics.Process.Start("http://support.developer.example/?p=2582")
             End If
         End If

@@ -16,8 +16,8 @@ Partial Public Class Form1
 
     Sub SwatchSave2()
         Try
-            Dim i As New Integer
-            Dim j As New Integer
+            Dim i As Integer
+            Dim j As Integer
             j = ListView1.Items.Count - 1
             ' With an empty list j is -1 and this gives a zero-length array, so an empty
             ' collection file is still written.
@@ -93,11 +93,10 @@ Partial Public Class Form1
         For Each item As ToolStripMenuItem In SwatchToolStripMenuItem.DropDownItems
             item.Checked = False
         Next
-        Dim x As New ToolStripMenuItem
-        x = CType(sender, ToolStripMenuItem)
+        Dim x As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         x.Checked = True
-        Dim cNAme As String = x.Text
-        NameBoxF1.Text = cNAme
+        Dim cName As String = x.Text
+        NameBoxF1.Text = cName
         Dim CTSecs As String = ""
 
         Try
@@ -105,7 +104,7 @@ Partial Public Class Form1
             For i = 0 To ListView1.Items.Count - 1
                 ' The lookup is by display name, so when two collections share a name the first
                 ' row's TSecs is used.
-                If ListView1.Items(i).SubItems(0).Text = cNAme Then
+                If ListView1.Items(i).SubItems(0).Text = cName Then
                     CTSecs = ListView1.Items(i).SubItems(1).Text
                     Exit For
                 End If
@@ -162,10 +161,8 @@ Partial Public Class Form1
     End Sub
 
     Private Function NumFormat(ByVal num As Double) As String
-        Dim stmp As String = ""
         ' Uses the current culture's group separator, e.g. 1234 becomes "1,234".
-        stmp = String.Format("{0:#,##0}", num)
-        Return stmp
+        Return String.Format("{0:#,##0}", num)
     End Function
 
 #End Region
@@ -187,27 +184,25 @@ Partial Public Class Form1
 
     Private Sub DeleteButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton1.Click
 
-        Dim dNAme As String = NameBoxF1.Text
-        Dim Test001 As Boolean = False
+        Dim Confirmed As Boolean = False
 
         ' When set007 is "1", the deletion goes ahead whatever answer is given in the dialog
         ' below.
         If SettingsFile.set007 = "1" Then
-            Test001 = True
+            Confirmed = True
         End If
 
         If System.Windows.Forms.MessageBox.Show("Are you sure you want to delete the following swatch collection?" _
         & vbNewLine & vbNewLine & NameBoxF1.Text, "Confirm deletion", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
         Else
-            Test001 = True
+            Confirmed = True
         End If
 
-        If Test001 = True Then
+        If Confirmed = True Then
 
             Try
 
                 Dim TSec1 As String = TSecsBox1.Text
-                Dim sNAme1 As String = NameBoxF1.Text
                 Dim ix As Integer?
 
                 For i = 0 To ListView1.Items.Count - 1
@@ -297,7 +292,7 @@ Partial Public Class Form1
 
     Function GetHexColor(ByVal c As Color) As String
         Dim my_Result As String
-        Dim RGBval As Integer = Convert.ToInt32(c.ToArgb)
+        Dim RGBval As Integer = c.ToArgb
         ' ToArgb puts alpha in the top byte and Hex drops leading zeros, so the last six digits
         ' are RRGGBB. Example: an opaque (0, 128, 255) gives "FF0080FF" and then "0080FF".
         my_Result = Strings.Right(Hex(RGBval), 6)
@@ -309,33 +304,27 @@ Partial Public Class Form1
     End Function
 
     Private Function GetRGBr(ByVal myColor As Color) As String
-        Dim R As String = myColor.R.ToString
-        Return R
+        Return myColor.R.ToString
     End Function
 
     Private Function GetRGBg(ByVal myColor As Color) As String
-        Dim G As String = myColor.G.ToString
-        Return G
+        Return myColor.G.ToString
     End Function
 
     Private Function GetRGBb(ByVal myColor As Color) As String
-        Dim B As String = myColor.B.ToString
-        Return B
+        Return myColor.B.ToString
     End Function
 
     Private Function GetHSBh(ByVal myColor As Color) As String
-        Dim H As String = myColor.GetHue.ToString
-        Return H
+        Return myColor.GetHue.ToString
     End Function
 
     Private Function GetHSBs(ByVal myColor As Color) As String
-        Dim S As String = myColor.GetSaturation.ToString
-        Return S
+        Return myColor.GetSaturation.ToString
     End Function
 
     Private Function GetHSBb(ByVal myColor As Color) As String
-        Dim B As String = myColor.GetBrightness.ToString
-        Return B
+        Return myColor.GetBrightness.ToString
     End Function
 
     Private Sub ColorsShowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorsShowToolStripMenuItem.Click
@@ -466,12 +455,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Function xGetHSV(ByVal myColor As Color) As Double()
 
-        Dim r As Byte = myColor.R
-        Dim R1 As Integer = r.ToString
-        Dim g As Byte = myColor.G
-        Dim g1 As Integer = g.ToString
-        Dim b As Byte = myColor.B
-        Dim b1 As Integer = b.ToString
+        Dim R1 As Integer = myColor.R
+        Dim g1 As Integer = myColor.G
+        Dim b1 As Integer = myColor.B
 
         Dim Result As Double
         Dim ListCol As New List(Of Int32)

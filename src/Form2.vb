@@ -20,12 +20,7 @@ Public Class Form2
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         QuitToolStripMenuItem.Enabled = False
 
-        Dim f As String = "Pixel scan"
-        If f = "" Then
-            Me.Text = Form1.AppTitle
-        Else
-            Me.Text = f
-        End If
+        Me.Text = "Pixel scan"
 
         'In the VIEW menu:  return the current zoom level to 100%
         Me.TopMost = True
@@ -62,13 +57,11 @@ Public Class Form2
         Loop Until wStart < 10
     End Sub
     Private Sub Form2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-
-        Dim acTitle As String = Form1.AppTitle
         ' Only a close started by the user is questioned. Closes from code or from Windows go
         ' through without a prompt.
         If e.CloseReason = CloseReason.UserClosing Then
             If xIsRunning Then
-                If MessageBox.Show(acTitle & " is currently extracting pixel colors.  Are you sure you want to abort the proces?", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                If MessageBox.Show(Form1.AppTitle & " is currently extracting pixel colors.  Are you sure you want to abort the proces?", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     ' CancelAsync only sets a request. DoWork checks it once per pixel.
                     BackgroundWorker1.CancelAsync()
                     BackgroundWorker2.CancelAsync()
@@ -367,15 +360,12 @@ Public Class Form2
         End If
         Dim Destination As New System.Drawing.Bitmap(NewSize.Width, NewSize.Height)
         Dim Thumbnail As Drawing.Graphics = Drawing.Graphics.FromImage(Destination)
-        Thumbnail.InterpolationMode =
-        Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
-        ' This assignment replaces the one above, so drawing uses nearest-neighbour sampling and
-        ' copies source pixels without blending.
+        ' Nearest-neighbour sampling copies source pixels without blending.
         Thumbnail.InterpolationMode =
         Drawing.Drawing2D.InterpolationMode.NearestNeighbor
         Thumbnail.DrawImage(Source, NewSize)
         Thumbnail.Dispose()
-        Return (Destination)
+        Return Destination
     End Function 'Rescale
     ''' <summary>
     ''' Rate is a fraction of full size, where 1.0 is 100%. Scaling always starts from the image
@@ -413,7 +403,6 @@ Public Class Form2
     Private Sub View90ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles View90ToolStripMenuItem.Click
         ViewCheckOff()
         View90ToolStripMenuItem.Checked = True
-        ScaleImage(image1, 0.9)
         ScaleImage(image1, 0.9)
     End Sub
     Private Sub View80ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles View80ToolStripMenuItem.Click
@@ -461,16 +450,13 @@ Public Class Form2
     ''' Each channel comes back as decimal text in the range 0–255.
     ''' </summary>
     Private Function GetRGBr(ByVal myColor As System.Drawing.Color) As String
-        Dim RedColRGB As String = myColor.R.ToString()
-        Return RedColRGB
+        Return myColor.R.ToString()
     End Function 'GetRGBr
     Private Function GetRGBg(ByVal myColor As System.Drawing.Color) As String
-        Dim GreenColRGB As String = myColor.G.ToString()
-        Return GreenColRGB
+        Return myColor.G.ToString()
     End Function 'GetRGBg
     Private Function GetRGBb(ByVal myColor As System.Drawing.Color) As String
-        Dim BlueColRGB As String = myColor.B.ToString()
-        Return BlueColRGB
+        Return myColor.B.ToString()
     End Function 'GetRGBb
     ''' <summary>
     ''' GetHue gives degrees from 0 to 360. GetSaturation and GetBrightness give 0–1 fractions in
@@ -478,26 +464,22 @@ Public Class Form2
     ''' decimal separator.
     ''' </summary>
     Private Function GetHSBh(ByVal myColor As System.Drawing.Color) As String
-        Dim HSBH As String = myColor.GetHue.ToString()
-        Return HSBH
+        Return myColor.GetHue.ToString()
     End Function
     Private Function GetHSBs(ByVal myColor As System.Drawing.Color) As String
-        Dim HSBS As String = myColor.GetSaturation.ToString()
-        Return HSBS
+        Return myColor.GetSaturation.ToString()
     End Function
     Private Function GetHSBb(ByVal myColor As System.Drawing.Color) As String
-        Dim HSBB As String = myColor.GetBrightness.ToString()
-        Return HSBB
+        Return myColor.GetBrightness.ToString()
     End Function
     ''' <summary>
     ''' Returns {hue 0–360 degrees, saturation 0–100, value 0–100} in the HSV model. Example:
     ''' (255,0,0) gives {0, 100, 100} and (0,0,255) gives {240, 100, 100}.
     ''' </summary>
     Private Function xGetHSV(ByVal myColor As System.Drawing.Color) As Double()
-        ' Converting the byte to a string and back to Integer keeps the same 0–255 value.
-        Dim r As Integer = myColor.R.ToString
-        Dim g As Integer = myColor.G.ToString
-        Dim b As Integer = myColor.B.ToString
+        Dim r As Integer = myColor.R
+        Dim g As Integer = myColor.G
+        Dim b As Integer = myColor.B
         Dim rgb = New List(Of Integer)
         rgb.Add(r)
         rgb.Add(g)
@@ -589,7 +571,6 @@ Public Class Form2
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object,
     ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Dim pgcounter As Integer
-        Dim HexColor As String
         Dim xPos As Integer
         Dim yPos As Integer
         Try
@@ -735,7 +716,7 @@ Public Class Form2
         ' ToArgb puts alpha in the top byte, and Right keeps only the RGB digits, so opaque black
         ' FF000000 gives "000000". Alpha is set to FF first, so a transparent pixel keeps its
         ' leading zeros too: transparent black gives "000000".
-        Dim i As Integer = Convert.ToInt32(c.ToArgb() Or &HFF000000)
+        Dim i As Integer = c.ToArgb() Or &HFF000000
         Dim strHex As String = Microsoft.VisualBasic.Right(Hex(i), 6)
         If Len(strHex) < 6 Then Return "Undetermined"
         Return strHex
@@ -812,7 +793,7 @@ Public Class Form2
     Public Function GetTSecs() As String
         Dim sTime As Long = Environment.TickCount And Integer.MaxValue
         Dim Current As DateTime = DateTime.Now
-        Dim cSec As String = CStr(Microsoft.VisualBasic.Right(CStr(sTime), 3))
+        Dim cSec As String = Microsoft.VisualBasic.Right(CStr(sTime), 3)
         Dim cTime As String = Current.Year & Format(Current.Month, "00") & Format(Current.Day, "00") & Format(Current.Hour, "00") & Format(Current.Minute, "00") & Format(Current.Second, "00")
 
         If sTime < 100 Then

@@ -11,14 +11,7 @@ Public Class Form3
 
         QuitToolStripMenuItem.Enabled = False
 
-        Dim s As String
-        s = "Saving swatch collection"
-
-        If s = "" Then
-            Me.Text = Form1.AppTitle
-        Else
-            Me.Text = s
-        End If
+        Me.Text = "Saving swatch collection"
 
         Form2.TopMost = False
         Form2.Enabled = False
@@ -33,10 +26,10 @@ Public Class Form3
         Form1.Form3Box1.Text = "0"
 
         ' Saves the window bounds into Form1 before the fade-out changes anything.
-        Form1.Form3LBox1.Text = CStr(Me.Left)
-        Form1.Form3TBox1.Text = CStr(Me.Top)
-        Form1.Form3WBox1.Text = CStr(Me.Width)
-        Form1.Form3HBox1.Text = CStr(Me.Height)
+        Form1.Form3LBox1.Text = Me.Left
+        Form1.Form3TBox1.Text = Me.Top
+        Form1.Form3WBox1.Text = Me.Width
+        Form1.Form3HBox1.Text = Me.Height
 
         ' The fade-in timer is stopped so it cannot raise the opacity again after this fade-out.
         TimerO.Enabled = False

@@ -10,12 +10,7 @@ Public Class Form4
         ' are the only ways out.
         QuitToolStripMenuItem.Enabled = False       'disable close option, breaks if clicked
 
-        Dim xtitle1 As String = "Renaming swatch collection..."       'set form title
-        If xtitle1 = "" Then
-            Me.Text = Form1.AppTitle
-        Else
-            Me.Text = xtitle1
-        End If
+        Me.Text = "Renaming swatch collection..."       'set form title
 
         ' Stays above the disabled main form, so the user cannot lose the dialog behind it.
         Me.TopMost = True

@@ -35,55 +35,40 @@ Partial Public Class Form5
     ''' work the same way.
     ''' </summary>
     Private Function GetRGBr(ByVal myColor As Color) As String
-        Dim myRGBValue As String
-        myRGBValue = myColor.R.ToString
-        Return myRGBValue
+        Return myColor.R.ToString
     End Function
     Private Function GetRGBg(ByVal myColor As Color) As String
-        Dim myRGBValue As String
-        myRGBValue = myColor.G.ToString
-        Return myRGBValue
+        Return myColor.G.ToString
     End Function
     Private Function GetRGBb(ByVal myColor As Color) As String
-        Dim myRGBValue As String
-        myRGBValue = myColor.B.ToString
-        Return myRGBValue
+        Return myColor.B.ToString
     End Function
     ''' <summary>
     ''' Color.GetHue gives degrees from 0 up to 360. ToString follows the current culture, so the
     ''' decimal separator can differ between machines.
     ''' </summary>
     Private Function GetHSBh(ByVal myColor As Color) As String
-        Dim myRGBValue As String
-        myRGBValue = myColor.GetHue.ToString
-        Return myRGBValue
+        Return myColor.GetHue.ToString
     End Function
     ''' <summary>
     ''' Color.GetSaturation and Color.GetBrightness work on the HSL model and return values from 0
     ''' to 1. They do not match the 0 to 100 HSV figures from xGetHSV, even for the same colour.
     ''' </summary>
     Private Function GetHSBs(ByVal myColor As Color) As String
-        Dim myRGBValue As String
-        myRGBValue = myColor.GetSaturation.ToString
-        Return myRGBValue
+        Return myColor.GetSaturation.ToString
     End Function
     Private Function GetHSBb(ByVal myColor As Color) As String
-        Dim myRGBValue As String
-        myRGBValue = myColor.GetBrightness.ToString
-        Return myRGBValue
+        Return myColor.GetBrightness.ToString
     End Function
     ''' <summary>
     ''' Computes HSV from the RGB bytes and returns {hue, saturation, brightness}. Hue runs from 0
     ''' up to 360, and saturation and brightness from 0 to 100. Alpha is ignored.
     ''' </summary>
     Private Function xGetHSV(ByVal myColor As System.Drawing.Color) As Double()
-        Dim xRed As New Integer
-        Dim xGreen As New Integer
-        Dim xBlue As New Integer
         ' Each channel is a byte, so every value here lies from 0 to 255.
-        xRed = CInt(myColor.R.ToString)
-        xGreen = CInt(myColor.G.ToString)
-        xBlue = CInt(myColor.B.ToString)
+        Dim xRed As Integer = myColor.R
+        Dim xGreen As Integer = myColor.G
+        Dim xBlue As Integer = myColor.B
         Dim xRGB As New List(Of Integer)
         xRGB.Add(xRed)
         xRGB.Add(xGreen)
@@ -130,9 +115,7 @@ Partial Public Class Form5
         Else
             xBrightness = 0
         End If
-        Dim xOutput As Double()
-        xOutput = {xHue, xSaturation, xBrightness}
-        Return xOutput
+        Return {xHue, xSaturation, xBrightness}
     End Function
     Private Sub ListView2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView2.SelectedIndexChanged
         If ListView2.SelectedItems.Count >= 1 Then

@@ -13,12 +13,7 @@ Public Class Form6
         ' Exit stays disabled here, so Ctrl+Q does nothing in this dialog.
         QuitToolStripMenuItem.Enabled = False
 
-        Dim AppTitle As String = "Exporting Colors"
-        If AppTitle = "" Then
-            Me.Text = Form1.AppTitle
-        Else
-            Me.Text = AppTitle
-        End If
+        Me.Text = "Exporting Colors"
 
         ' Centers horizontally over Form1 only when no left or top position has been stored yet.
         If Form1.Form6LBox1.Text = "" Or Form1.Form6TBox1.Text = "" Then
