@@ -390,7 +390,6 @@ Partial Public Class Form1
         Dim strPath As String
         Dim NameOfTheFile As String
         Dim strPathDB1 As String
-        Dim strPathDB2 As String
 
         strPath = set002
 
@@ -405,12 +404,7 @@ Partial Public Class Form1
         If MyFDV0.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
                 strPathDB1 = MyFDV0.FileName
-                ' Whatever file the user picked is copied to this fixed name under AppData,
-                ' CompanyFolder and AppFolder.
-                strPathDB2 = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\" + CompanyFolder + "\" + AppFolder + "\Data58630.accdb"
-
-                ' GetFullPath normalises the combined path before it is used as the copy target.
-                strPathDB2 = IO.Path.GetFullPath(strPathDB2)
+                ' Whatever file the user picked is copied to the data file's place, myPath.
                 ' Set the NameOfTheFile
                 NameOfTheFile = IO.Path.GetFileName(strPathDB1)
                 ' Check the file
@@ -419,7 +413,7 @@ Partial Public Class Form1
                 If NameOfTheFile = "Data58630.accdb" Then
                     ' AllDialogs shows the Windows progress and overwrite dialogs. A cancel throws,
                     ' so the timer below starts only once the file has been copied.
-                    My.Computer.FileSystem.CopyFile(strPathDB1, strPathDB2, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
+                    My.Computer.FileSystem.CopyFile(strPathDB1, myPath, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.ThrowException)
                     FileCopyT1.Enabled = True
                 Else
                     MsgBox("Please select a file whose name is Data58630.accdb")
@@ -438,14 +432,8 @@ Partial Public Class Form1
     Private Sub FileCopyT1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileCopyT1.Tick
         ' CopyFile has returned before the timer starts, so one check is enough.
         FileCopyT1.Enabled = False
-        Dim appdbpth As String
-        ' This path must match the destination built in ToolStripStatusLabel4_Click, or the timer
-        ' watches a different file from the one that was copied.
-        appdbpth = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\" + CompanyFolder + "\" + AppFolder + "\Data58630.accdb"
-
-        appdbpth = IO.Path.GetFullPath(appdbpth)
-        ' Check the file size
-        Dim info As New System.IO.FileInfo(appdbpth)
+        ' Check the size of the file that ToolStripStatusLabel4_Click copied to myPath
+        Dim info As New System.IO.FileInfo(myPath)
         Dim len = info.Length
 
         ' The copy counts as done only when the file at the destination is at least 520000 bytes.
