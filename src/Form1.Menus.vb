@@ -386,24 +386,24 @@ Partial Public Class Form1
 
     Private Sub ToolStripStatusLabel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel4.Click
         ' Copying a database file
-        Dim MyFDV0 As New OpenFileDialog()
+        Dim DataFileDialog As New OpenFileDialog()
         Dim strPath As String
         Dim NameOfTheFile As String
         Dim strPathDB1 As String
 
         strPath = set002
 
-        MyFDV0.Filter = "Data File (accdb)|*accdb"
-        MyFDV0.Title = "Locating the data file (Data58630.accdb)..."
+        DataFileDialog.Filter = "Data File (accdb)|*accdb"
+        DataFileDialog.Title = "Locating the data file (Data58630.accdb)..."
         ' The dialog starts in set002 if that folder exists, otherwise on the Desktop.
         If Not Directory.Exists(strPath) Then
-            MyFDV0.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+            DataFileDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         Else
-            MyFDV0.InitialDirectory = strPath
+            DataFileDialog.InitialDirectory = strPath
         End If
-        If MyFDV0.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If DataFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                strPathDB1 = MyFDV0.FileName
+                strPathDB1 = DataFileDialog.FileName
                 ' Whatever file the user picked is copied to the data file's place, myPath.
                 ' Set the NameOfTheFile
                 NameOfTheFile = IO.Path.GetFileName(strPathDB1)
@@ -456,19 +456,19 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ScanOpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScanOpenToolStripMenuItem.Click
-        Dim MyFDV2 As New OpenFileDialog()
+        Dim ImageFileDialog As New OpenFileDialog()
         Dim strPath As String
         strPath = set002
 
-        MyFDV2.Filter = "Image Files (bmp, jpg, png, tif)|*.bmp;*.jpg; *.jpeg; *.png; *.tif; *.tiff"
+        ImageFileDialog.Filter = "Image Files (bmp, jpg, png, tif)|*.bmp;*.jpg; *.jpeg; *.png; *.tif; *.tiff"
         If Not Directory.Exists(strPath) Then
-            MyFDV2.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+            ImageFileDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         Else
-            MyFDV2.InitialDirectory = strPath
+            ImageFileDialog.InitialDirectory = strPath
         End If
-        If MyFDV2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If ImageFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                Dim singleFileName As String = MyFDV2.FileName
+                Dim singleFileName As String = ImageFileDialog.FileName
                 ' Form2 is shown first and then placed. Saved position and size from the boxes are
                 ' used only when the text is present.
                 Form2.Show()

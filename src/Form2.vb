@@ -575,7 +575,7 @@ Public Class Form2
         Dim yPos As Integer
         Try
             ' Pixels are read from this copy rather than from image1.
-            Dim x As New System.Drawing.Bitmap(image1)
+            Dim pixels As New System.Drawing.Bitmap(image1)
             ' Used only for the progress percentage.
             Dim tnCount As Long = image1.Width * image1.Height
             pgcounter = 1
@@ -587,11 +587,11 @@ Public Class Form2
                         e.Cancel = True
                         ' Leaving with e.Cancel set makes RunWorkerCompleted take its Cancelled
                         ' branch. Colours found so far stay in ListBox1.
-                        x.Dispose()
+                        pixels.Dispose()
                         Exit Sub
                     Else
                         ' Calculate values here..
-                        Dim myColor As System.Drawing.Color = x.GetPixel(xPos, yPos)
+                        Dim myColor As System.Drawing.Color = pixels.GetPixel(xPos, yPos)
                         Dim colRGB As String = GetHexColor(myColor)
                         AddListBoxItem(colRGB)
                         ' Example: a 200x100 image has 20000 pixels. Pixel 1 reports 0.005,
@@ -602,7 +602,7 @@ Public Class Form2
                     End If
                 Next yPos
             Next xPos
-            x.Dispose()
+            pixels.Dispose()
 
         Catch ex As Exception
             MsgBox("An error has occurred: " & ex.Message)
