@@ -395,7 +395,6 @@ Public Class Form4
         ' Below 100 the tick count has fewer than three digits, so it is padded. For example, 42
         ' becomes "042" and 5 becomes "005".
         If xnow1 < 100 Then
-            Dim xtsecs1 As String
             Dim xtyear1 As String = timeDisplay1.Year
             Dim xtmonth1 As String = Format(timeDisplay1.Month, "00")
             Dim xtday1 As String = Format(timeDisplay1.Day, "00")
@@ -403,10 +402,8 @@ Public Class Form4
             Dim xtminute1 As String = Format(timeDisplay1.Minute, "00")
             Dim xtsecond1 As String = Format(timeDisplay1.Second, "00")
             Dim xtms1 As String = Format(xnow1, "000")
-            xtsecs1 = xtyear1 & xtmonth1 & xtday1 & xthour1 & xtminute1 & xtsecond1 & xtms1
-            Return xtsecs1
+            Return xtyear1 & xtmonth1 & xtday1 & xthour1 & xtminute1 & xtsecond1 & xtms1
         Else
-            Dim xtsecs1 As String
             ' Keeps the last three digits of the tick count. For example, 123456 gives "456".
             Dim xtmicro1 As String = Microsoft.VisualBasic.Right(xnow1, 3)
             Dim xtyear1 As String = timeDisplay1.Year
@@ -415,8 +412,7 @@ Public Class Form4
             Dim xthour1 As String = Format(timeDisplay1.Hour, "00")
             Dim xtminute1 As String = Format(timeDisplay1.Minute, "00")
             Dim xtsecond1 As String = Format(timeDisplay1.Second, "00")
-            xtsecs1 = xtyear1 & xtmonth1 & xtday1 & xthour1 & xtminute1 & xtsecond1 & xtmicro1
-            Return xtsecs1
+            Return xtyear1 & xtmonth1 & xtday1 & xthour1 & xtminute1 & xtsecond1 & xtmicro1
         End If
 
     End Function
