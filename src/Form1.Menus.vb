@@ -509,35 +509,7 @@ Partial Public Class Form1
         ' elements
         ListView1.Items.Add(New ListViewItem(New String() {n0, t0}))
 
-        ' The whole list is rewritten on every call, so the file always mirrors ListView1 in full,
-        ' with column 0 as the name and column 1 as t0.
-        Dim thisSwatch As cSwatch(), swatchSerial As XmlSerializer, swatchStream As FileStream
-        Dim UpToCount As Integer
-        Dim I As Integer
-        Try
-            ' assign counter
-            UpToCount = ListView1.Items.Count - 1
-            ' declare array based on the count
-            ReDim thisSwatch(UpToCount)
-
-            For I = 0 To UpToCount
-                ' loop based on the size of the array
-                thisSwatch(I) = New cSwatch
-                ' Sets Array variable value based on each item of the list view
-                thisSwatch(I).cName = ListView1.Items(I).SubItems(0).Text
-                thisSwatch(I).cTSecs = ListView1.Items(I).SubItems(1).Text
-            Next
-
-            swatchSerial = New XmlSerializer(GetType(cSwatch()))
-            ' FileMode.Create truncates an existing file before the new array is written.
-            swatchStream = New FileStream(settingsxml1, FileMode.Create)
-
-            Using swatchStream
-                swatchSerial.Serialize(swatchStream, thisSwatch)
-            End Using
-        Catch ex As Exception
-            MsgBox("An error has occurred: " & ex.Message)
-            Exit Sub
-        End Try
+        ' SwatchSave2 rewrites the whole file from ListView1, the new row included.
+        SwatchSave2()
     End Sub
 End Class
