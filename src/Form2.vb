@@ -714,11 +714,10 @@ Public Class Form2
     'Function to convert Color to Hex
     Public Function GetHexColor(ByVal c As Color) As String
         ' ToArgb puts alpha in the top byte, and Right keeps only the RGB digits, so opaque black
-        ' FF000000 gives "000000". Alpha is set to FF first, so a transparent pixel keeps its
-        ' leading zeros too: transparent black gives "000000".
+        ' FF000000 gives "000000". Alpha is set to FF first, so Hex always has eight digits and a
+        ' transparent pixel keeps its leading zeros too: transparent black gives "000000".
         Dim i As Integer = c.ToArgb() Or &HFF000000
         Dim strHex As String = Microsoft.VisualBasic.Right(Hex(i), 6)
-        If Len(strHex) < 6 Then Return "Undetermined"
         Return strHex
     End Function
 
